@@ -213,7 +213,6 @@ Namespace Report.Components
         Public Event GetValue As StiGetValueEventHandler
 
         Private ReadOnly stored As New List(Of StiText)
-        Private lastText As String
 
         ''' <summary>Fills in the rendered cells whose GetValue asked StoreToPrinted.</summary>
         Public Sub SetText(ByVal getValue As StiGetValue)
@@ -239,13 +238,7 @@ Namespace Report.Components
         Friend Function Render(ByVal top As Double) As StiText
             Dim e As New StiGetValueEventArgs()
             RaiseEvent GetValue(Me, e)
-            Dim text As String = Shown(e.Value)
-            If ProcessingDuplicates = StiProcessingDuplicatesType.Hide Then
-                Dim repeated As Boolean = text = lastText
-                lastText = text
-                If repeated Then text = ""
-            End If
-            TextValue = text
+            TextValue = Shown(e.Value)
             Dim cell As StiText = CType(MemberwiseClone(), StiText)
             cell.ClientRectangle = New RectangleD(ClientRectangle.X, ClientRectangle.Y + top, ClientRectangle.Width, ClientRectangle.Height)
             If e.StoreToPrinted Then stored.Add(cell)

@@ -10,6 +10,8 @@ Namespace Report
         Private template As StiPage
         Private current As StiPage
         Private top As Double
+        ' The text each cell that hides duplicates printed last.
+        Private ReadOnly lastTexts As New Dictionary(Of StiText, String)
 
         Public Sub New(ByVal report As StiReport)
             Me.report = report
@@ -140,7 +142,17 @@ Namespace Report
         Private Function PrintComponent(ByVal component As StiComponent, ByVal offset As Double) As Boolean
             Dim state As Object() = component.BeginPrint()
             Dim printed As Boolean = component.Enabled
-            If printed AndAlso TypeOf component Is StiText Then current.Components.Add(CType(component, StiText).Render(offset))
+            If printed AndAlso TypeOf component Is StiText Then
+                Dim text As StiText = CType(component, StiText)
+                Dim cell As StiText = text.Render(offset)
+                If text.ProcessingDuplicates = StiProcessingDuplicatesType.Hide Then
+                    Dim last As String = Nothing
+                    Dim repeated As Boolean = lastTexts.TryGetValue(text, last) AndAlso last = cell.TextValue
+                    lastTexts(text) = cell.TextValue
+                    If repeated Then cell.TextValue = ""
+                End If
+                current.Components.Add(cell)
+            End If
             component.EndPrint(state)
             Return printed
         End Function
