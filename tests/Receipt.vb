@@ -18,6 +18,20 @@ Public Module Receipt
         Next
     End Sub
 
+    ''' <summary>A sample data file of the example, copied beside the tests.</summary>
+    Public Function Sample(ByVal file As String) As DataSet
+        Dim data As New DataSet()
+        data.ReadXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, file))
+        Return data
+    End Function
+
+    ''' <summary>Sets a column in every row of the table.</summary>
+    Public Sub SetAll(ByVal table As DataTable, ByVal column As String, ByVal value As String)
+        For Each row As DataRow In table.Rows
+            row(column) = value
+        Next
+    End Sub
+
     ''' <summary>What the report prints on the data, a line each, its spaces folded.</summary>
     Public Function Print(ByVal report As Stimulsoft.Report.StiReport, ByVal data As DataSet) As String()
         report.RegData(data)
