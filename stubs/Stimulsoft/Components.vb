@@ -30,7 +30,6 @@ Namespace Report.Components
     End Enum
 
     Public Enum StiTextQuality
-        Standard
         Typographic
     End Enum
 

@@ -42,7 +42,6 @@ Namespace Base.Drawing
     End Enum
 
     Public Enum StiVertAlignment
-        Top
         Center
     End Enum
 

@@ -15,7 +15,6 @@ Namespace Report
     End Enum
 
     Public Enum StiReportCacheMode
-        Off
         [On]
     End Enum
 
