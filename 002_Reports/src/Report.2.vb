@@ -170,7 +170,7 @@ Partial Public Class Report
     End Sub
 
     Private Sub Text76_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
-        If (Me.SysCompanyProfile.Address2.ToString().ToLower() = ToString("''").ToLower()) Then
+        If (Me.SysCompanyProfile.Address3.ToString().ToLower() = ToString("''").ToLower()) Then
             CType(sender, Stimulsoft.Report.Components.IStiTextBrush).TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Red)
             CType(sender, Stimulsoft.Report.Components.IStiBrush).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
             CType(sender, Stimulsoft.Report.Components.IStiFont).Font = New System.Drawing.Font("Arial", 8!)
@@ -183,7 +183,7 @@ Partial Public Class Report
     End Sub
 
     Private Sub Text77_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
-        If (Me.SysCompanyProfile.TelNo.ToString().ToLower() = ToString("''").ToLower()) Then
+        If (Me.SysCompanyProfile.FaxNo.ToString().ToLower() = ToString("''").ToLower()) Then
             CType(sender, Stimulsoft.Report.Components.IStiTextBrush).TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Red)
             CType(sender, Stimulsoft.Report.Components.IStiBrush).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
             CType(sender, Stimulsoft.Report.Components.IStiFont).Font = New System.Drawing.Font("Arial", 8!)
@@ -445,7 +445,7 @@ Partial Public Class Report
     Private Sub Footer8_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
         If (CType(Stimulsoft.Report.StiReport.ChangeType(Me.CashSales.BillDiscount, GetType(Decimal), true), Decimal) = 0) Then
             CType(sender, Stimulsoft.Report.Components.IStiBrush).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
-            CType(sender, Stimulsoft.Report.Components.StiComponent).Enabled = true
+            CType(sender, Stimulsoft.Report.Components.StiComponent).Enabled = false
         End If
     End Sub
 
