@@ -134,9 +134,9 @@ Partial Public Class Report
     End Sub
 
     Public Sub Text129__GetValue(ByVal sender As Object, ByVal e As StiGetValueEventArgs)
-        ' This line uses NetAmount rather than NetAmountWithBankCharges. NetAmount 98.03 with
-        ' CentBalance -0.03 prints 98.00.
-        e.Value = Text129.TextFormat.Format(CheckExcelValue(sender, CashSales.NetAmount + CashSales.CentBalance))
+        ' This line uses NetAmountWithBankCharges, matching TOTAL. NetAmountWithBankCharges 100.03
+        ' with CentBalance -0.03 prints 100.00.
+        e.Value = Text129.TextFormat.Format(CheckExcelValue(sender, CashSales.NetAmountWithBankCharges + CashSales.CentBalance))
     End Sub
 
     Private Sub Footer25_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)

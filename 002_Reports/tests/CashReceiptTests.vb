@@ -31,7 +31,7 @@ Public Class CashReceiptTests
                      {"Member 10% (2.40)", "TOTAL : 38.10", "(Lee)", "****Thank You.****", "Please Come Again.", "Another Concept by Harbor Lane", "Visit us at : www.kedaimakansedap.my"}), printed(0))
         Assert.Equal(header.Concat({"Check # : C000457 Pax(S) : 3", "Date : " & New Date(2026, 12, 15, 19, 42, 10).ToString(), "Cashier : Aminah"}).Concat(items.Select(Function(line) If(line = "@", "Discount : 10.00 % (2.40)", line))).Concat(
                      {"Total Item Discount: (2.40)", "Bill Discount : (3.00)", "Govt Tax : 2.32", "Service Charge 10% : 3.51", "BankCharges : 0.84", "Rounding Adj : -0.02",
-                      "TOTAL : 41.75", "Amount To Be Paid : 40.91", "Deposit : 10.00", "VISA 20.00", "4111********1111 A12345", "CASH 20.00", "Change : 8.25",
+                      "TOTAL : 41.75", "Amount To Be Paid : 41.75", "Deposit : 10.00", "VISA 20.00", "4111********1111 A12345", "CASH 20.00", "Change : 8.25",
                       "Points Collected : 41.00", "Last Available Points : 250.00", "Total Savings : 5.40", "(Guest Signature)",
                       "****Thank You.****", "Please Come Again.", "Another Concept by Sample Lounge Group", "Visit us at : www.kedaimakansedap.my"}), printed(2))
     End Sub
