@@ -286,7 +286,7 @@ Partial Public Class Report
     End Sub
 
     Private Sub Text25_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
-        If SysCompanyProfile.Address2.ToString.ToLower = ToString("''").ToLower Then
+        If SysCompanyProfile.Address3.ToString.ToLower = ToString("''").ToLower Then
             CType(sender, IStiTextBrush).TextBrush = New StiSolidBrush(Color.Red)
             CType(sender, IStiBrush).Brush = New StiSolidBrush(Color.Transparent)
             CType(sender, IStiFont).Font = New Font("Arial", 8)
@@ -299,7 +299,7 @@ Partial Public Class Report
     End Sub
 
     Private Sub Text26_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
-        If SysCompanyProfile.TelNo.ToString.ToLower = ToString("''").ToLower Then
+        If SysCompanyProfile.FaxNo.ToString.ToLower = ToString("''").ToLower Then
             CType(sender, IStiTextBrush).TextBrush = New StiSolidBrush(Color.Red)
             CType(sender, IStiBrush).Brush = New StiSolidBrush(Color.Transparent)
             CType(sender, IStiFont).Font = New Font("Arial", 8)

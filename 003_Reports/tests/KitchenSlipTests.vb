@@ -25,10 +25,10 @@ Public Class KitchenSlipTests
     End Sub
 
     <Fact>
-    Public Sub WithoutTableTheOrderByAndTableNoLabelsDoNotPrint()
+    Public Sub WithoutTableTheOrderByAndTableNoLinesDoNotPrint()
         Dim lines As String() = Slip("", {"1", 1, "[1]", "Fried Rice", 2D, "", "dine in", "Dine In"})
 
-        Assert.DoesNotContain(lines, Function(line) line.Contains("Order By") OrElse line.Contains("Table No"))
+        Assert.DoesNotContain(lines, Function(line) line.Contains("Order By") OrElse line.Contains("Aminah") OrElse line.Contains("Table No"))
         Assert.Contains("Bill No : H000123", lines)
     End Sub
 
