@@ -151,7 +151,7 @@ Public Class Report
 
     Private Sub Text9_Conditions(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        If Me.Kitchen.TableNo.ToString().ToLower = Me.ToString("''").ToLower Then
+        If Me.Kitchen.TableNo.ToString().ToLower = Me.ToString("").ToLower Then
 
             CType(sender, Stimulsoft.Report.Components.IStiTextBrush).TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Red)
             CType(sender, Stimulsoft.Report.Components.IStiBrush).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
