@@ -192,7 +192,7 @@ Partial Public Class Report
     End Sub
 
     Private Sub Text2_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
-        If SysCompanyProfile.Address2.ToString().ToLower() = ToString("''").ToLower() Then
+        If SysCompanyProfile.Address3.ToString().ToLower() = ToString("''").ToLower() Then
             CType(sender, Stimulsoft.Report.Components.IStiTextBrush).TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Red)
             CType(sender, Stimulsoft.Report.Components.IStiBrush).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
             CType(sender, Stimulsoft.Report.Components.IStiFont).Font = New System.Drawing.Font("Arial", 8.0F)
@@ -235,7 +235,7 @@ Partial Public Class Report
     End Sub
 
     Private Sub Text53_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
-        If SysCompanyProfile.Address1.ToString().ToLower() = ToString("''").ToLower() Then
+        If SysCompanyProfile.FaxNo.ToString().ToLower() = ToString("''").ToLower() Then
             CType(sender, Stimulsoft.Report.Components.IStiTextBrush).TextBrush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Red)
             CType(sender, Stimulsoft.Report.Components.IStiBrush).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
             CType(sender, Stimulsoft.Report.Components.IStiFont).Font = New System.Drawing.Font("Arial", 8.0F)
