@@ -116,7 +116,7 @@ Partial Class Report
     Private Sub Footer19_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
         If (CDec(ChangeType(CashSales.BillDiscount, GetType(Decimal), true)) = 0) Then
             CType(sender,Stimulsoft.Report.Components.IStiBrush).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
-            CType(sender,Stimulsoft.Report.Components.StiComponent).Enabled = true
+            CType(sender,Stimulsoft.Report.Components.StiComponent).Enabled = False
         End If
     End Sub
 
