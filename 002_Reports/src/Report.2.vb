@@ -92,16 +92,16 @@ Partial Public Class Report
     ''' </summary>
     Private Sub Page2_Conditions(ByVal sender As Object, ByVal e As System.EventArgs)
         ' This first test covers a card payment that has no discount of either kind.
-        If (Convert.ToDouble(CType(Stimulsoft.Report.StiReport.ChangeType(Me.CashSales.ItemDiscount, GetType(Decimal), true), Decimal)) = 0 _
-                    AndAlso (Convert.ToDouble(CType(Stimulsoft.Report.StiReport.ChangeType(Me.CashSales.BillDiscount, GetType(Decimal), true), Decimal)) = 0 _
-                    AndAlso Convert.ToDouble(CType(Stimulsoft.Report.StiReport.ChangeType(Me.CashSales.Card, GetType(Decimal), true), Decimal)) <> 0)) Then
+        If (CType(Stimulsoft.Report.StiReport.ChangeType(Me.CashSales.ItemDiscount, GetType(Decimal), true), Decimal) = 0 _
+                    AndAlso (CType(Stimulsoft.Report.StiReport.ChangeType(Me.CashSales.BillDiscount, GetType(Decimal), true), Decimal) = 0 _
+                    AndAlso CType(Stimulsoft.Report.StiReport.ChangeType(Me.CashSales.Card, GetType(Decimal), true), Decimal) <> 0)) Then
             CType(sender, Stimulsoft.Report.Components.IStiBrush).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
             CType(sender, Stimulsoft.Report.Components.StiComponent).Enabled = false
         End If
 
         ' This runs after the first test and disables Page2 on its own whenever Card is zero.
         ' Nothing in this handler sets Enabled back to true.
-        If (Convert.ToDouble(CType(Stimulsoft.Report.StiReport.ChangeType(Me.CashSales.Card, GetType(Decimal), true), Decimal)) = 0) Then
+        If (CType(Stimulsoft.Report.StiReport.ChangeType(Me.CashSales.Card, GetType(Decimal), true), Decimal) = 0) Then
             CType(sender, Stimulsoft.Report.Components.IStiBrush).Brush = New Stimulsoft.Base.Drawing.StiSolidBrush(System.Drawing.Color.Transparent)
             CType(sender, Stimulsoft.Report.Components.StiComponent).Enabled = false
         End If
