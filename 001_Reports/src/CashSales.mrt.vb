@@ -484,8 +484,7 @@ Partial Public Class Report
     ''' appears in the Text19 cell.
     ''' </summary>
     Public Function Text19_GetValue_End(ByVal sender As Stimulsoft.Report.Components.StiComponent) As String
-        Dim value As String = Text19.TextFormat.Format(CheckExcelValue(sender, CDec(StiReport.ChangeType(Text19_Sum.GetValue(), GetType(Decimal), True))))
-        Return value
+        Return Text19.TextFormat.Format(CheckExcelValue(sender, CDec(StiReport.ChangeType(Text19_Sum.GetValue(), GetType(Decimal), True))))
     End Function
 
     Public Sub Text22__GetValue(ByVal sender As System.Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)

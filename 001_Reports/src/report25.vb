@@ -58,8 +58,7 @@ Partial Class Report
     ''' For example, rows of 3.00 and 1.80 GST plus 0.12 give 4.92.
     ''' </summary>
     Public Function Text101_GetValue_End(ByVal sender As Stimulsoft.Report.Components.StiComponent) As String
-        Dim result As String = ToString(sender, Decimal.Add(CDec(ChangeType(Text101_Sum.GetValue, GetType(Decimal), true)), CashSales.Tax1fGstAmt), true)
-        Return result
+        Return ToString(sender, Decimal.Add(CDec(ChangeType(Text101_Sum.GetValue, GetType(Decimal), true)), CashSales.Tax1fGstAmt), true)
     End Function
     
     Public Sub Text28__GetValue(ByVal sender As Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)
@@ -294,8 +293,7 @@ Partial Class Report
     ''' Converts the group's GST sum to Decimal before formatting.
     ''' </summary>
     Public Function Text98_GetValue_End(ByVal sender As Stimulsoft.Report.Components.StiComponent) As String
-        Dim result As String = ToString(sender, CDec(ChangeType(Text98_Sum.GetValue, GetType(Decimal), true)), true)
-        Return result
+        Return ToString(sender, CDec(ChangeType(Text98_Sum.GetValue, GetType(Decimal), true)), true)
     End Function
     
     ''' <summary>
@@ -311,8 +309,7 @@ Partial Class Report
     ''' Converts the group's taxable-amount sum to Decimal before formatting.
     ''' </summary>
     Public Function Text99_GetValue_End(ByVal sender As Stimulsoft.Report.Components.StiComponent) As String
-        Dim result As String = ToString(sender, CDec(ChangeType(Text99_Sum.GetValue, GetType(Decimal), true)), true)
-        Return result
+        Return ToString(sender, CDec(ChangeType(Text99_Sum.GetValue, GetType(Decimal), true)), true)
     End Function
     
     ''' <summary>

@@ -37,11 +37,9 @@ Partial Public Class Report
     ''' running one.
     ''' </summary>
     Public Function Text21_GetValue_End(ByVal sender As Stimulsoft.Report.Components.StiComponent) As String
-        Dim funcValue As String = ""
         ' A null sum converts to 0 before formatting, so an empty data set prints a formatted
         ' zero, not a blank.
-        funcValue = Me.Text21.TextFormat.Format(Me.CheckExcelValue(sender, CType(Stimulsoft.Report.StiReport.ChangeType(Me.Text21_Sum.GetValue(), GetType(Decimal), true), Decimal)))
-        Return funcValue
+        Return Me.Text21.TextFormat.Format(Me.CheckExcelValue(sender, CType(Stimulsoft.Report.StiReport.ChangeType(Me.Text21_Sum.GetValue(), GetType(Decimal), true), Decimal)))
     End Function
 
     Public Sub Text20__GetValue(ByVal sender As Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)
@@ -417,11 +415,9 @@ Partial Public Class Report
     End Sub
 
     Public Function Text113_GetValue_End(ByVal sender As Stimulsoft.Report.Components.StiComponent) As String
-        Dim funcValue As String = ""
         ' The aggregate is read only here, after all rows, and a null result prints as a formatted
         ' zero.
-        funcValue = Me.Text113.TextFormat.Format(Me.CheckExcelValue(sender, CType(Stimulsoft.Report.StiReport.ChangeType(Me.Text113_Sum.GetValue(), GetType(Decimal), true), Decimal)))
-        Return funcValue
+        Return Me.Text113.TextFormat.Format(Me.CheckExcelValue(sender, CType(Stimulsoft.Report.StiReport.ChangeType(Me.Text113_Sum.GetValue(), GetType(Decimal), true), Decimal)))
     End Function
 
     Public Sub Text114__GetValue(ByVal sender As Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)

@@ -28,9 +28,7 @@ Partial Public Class Report
     ''' and a Tax1fGstAmt of 0.60 prints 5.10.
     ''' </summary>
     Function Text43_GetValue_End(ByVal sender As Stimulsoft.Report.Components.StiComponent) As String
-        Dim value As String = ToString(sender, CDec(ChangeType(Text43_Sum.GetValue(), GetType(Decimal), True)) + HoldSales.Tax1fGstAmt, True)
-
-        Text43_GetValue_End = value
+        Return ToString(sender, CDec(ChangeType(Text43_Sum.GetValue(), GetType(Decimal), True)) + HoldSales.Tax1fGstAmt, True)
     End Function
 
     Sub Text60__GetValue(ByVal sender As System.Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)
@@ -190,9 +188,7 @@ Partial Public Class Report
     End Sub
 
     Function Text66_GetValue_End(ByVal sender As Stimulsoft.Report.Components.StiComponent) As String
-        Dim value As String = ToString(sender, CDec(ChangeType(Text66_Sum.GetValue(), GetType(Decimal), True)), True)
-
-        Text66_GetValue_End = value
+        Return ToString(sender, CDec(ChangeType(Text66_Sum.GetValue(), GetType(Decimal), True)), True)
     End Function
 
     Sub Text67__GetValue(ByVal sender As System.Object, ByVal e As Stimulsoft.Report.Events.StiGetValueEventArgs)
@@ -201,9 +197,7 @@ Partial Public Class Report
     End Sub
 
     Function Text67_GetValue_End(ByVal sender As Stimulsoft.Report.Components.StiComponent) As String
-        Dim value As String = ToString(sender, CDec(ChangeType(Text67_Sum.GetValue(), GetType(Decimal), True)), True)
-
-        Text67_GetValue_End = value
+        Return ToString(sender, CDec(ChangeType(Text67_Sum.GetValue(), GetType(Decimal), True)), True)
     End Function
 
 
